@@ -12,16 +12,17 @@ Module Ui
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Sub Click(pControl As Control)
-        GetType(Control).GetMethod("OnClick", Hidden).Invoke(pControl, {EventArgs.Empty})
+    ''' <summary>Raises pTarget's event pEvent through its On... method, as a user or the system does.</summary>
+    Sub Raise(pTarget As Object, pEvent As String, Optional pArgs As EventArgs = Nothing)
+        pTarget.GetType().GetMethod("On" & pEvent, Hidden).Invoke(pTarget, {If(pArgs, EventArgs.Empty)})
     End Sub
 
-    Sub DoubleClick(pControl As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Hidden).Invoke(pControl, {EventArgs.Empty})
+    Sub Click(pControl As Control)
+        Raise(pControl, "Click")
     End Sub
 
     Sub Tick(pTimer As Timer)
-        GetType(Timer).GetMethod("OnTick", Hidden).Invoke(pTimer, {EventArgs.Empty})
+        Raise(pTimer, "Tick")
     End Sub
 
     Function Field(pObject As Object, pName As String) As Object
@@ -68,8 +69,8 @@ Module Ui
 End Module
 
 ''' <summary>
-''' lap2.db in the current folder, made anew with the timing board's connection string and the tables
-''' that the board reads.
+''' lap2.db in the current folder, opened with the timing board's connection string; made anew with
+''' the tables that the board reads unless the practice program made it.
 ''' </summary>
 Class Lap2Db
     Implements IDisposable
@@ -77,11 +78,14 @@ Class Lap2Db
     Public Const ConnectionString As String = "Version=3;Data Source=lap2.db;New=False;Compress=True;Pooling=True;Password=YOUR_DB_PASSWORD"
     Private ReadOnly con As SQLiteConnection
 
-    Sub New()
-        SQLiteConnection.ClearAllPools()
-        IO.File.Delete("lap2.db")
+    Sub New(Optional pBoardTables As Boolean = True)
+        If pBoardTables Then
+            SQLiteConnection.ClearAllPools()
+            IO.File.Delete("lap2.db")
+        End If
         con = New SQLiteConnection(ConnectionString)
         con.Open()
+        If Not pBoardTables Then Exit Sub
         Exec("create table m_tp(tp_no INTEGER PRIMARY KEY, class TEXT, team TEXT, driver_name TEXT, data_hide INTEGER DEFAULT 0)")
         Exec("create table session_h(session_id INTEGER PRIMARY KEY, tp_no INTEGER, session_start_time TEXT, laps INTEGER, best_lap INTEGER, ave_lap INTEGER, cont_best_lap INTEGER, run_flg INTEGER)")
     End Sub
