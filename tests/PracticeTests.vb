@@ -3,9 +3,10 @@ Imports Practice2
 Imports Xunit
 Imports Practice = Practice2.My.MyProject
 Imports PracticeResources = Practice2.My.Resources.Resources
+Imports PracticeSettings = Practice2.My.MySettings
 
-''' <summary>The practice program's main window and data: jobs P1, P3, P4 and P7.</summary>
-Public Class PracticeTests
+''' <summary>The practice program's main window, data and dialogs: jobs P1-P8.</summary>
+Partial Public Class PracticeTests
     Implements IDisposable
 
     Private Main As FormMain
@@ -13,10 +14,16 @@ Public Class PracticeTests
     Sub New()
         SQLiteConnection.ClearAllPools()
         IO.File.Delete("lap2.db")
+        PracticeSettings.Default.Reset()
     End Sub
 
+    ''' <summary>Closes the main window and drops the dialogs, which hold its connection.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If Main IsNot Nothing Then Main.Close()
+        Practice.Forms.FormLap = Nothing
+        Practice.Forms.FormTP = Nothing
+        Practice.Forms.FormConfig = Nothing
+        Practice.Forms.FormDriverList = Nothing
     End Sub
 
     ''' <summary>Starts the main window as the program does, closing the one before.</summary>

@@ -32,12 +32,13 @@ Module Ui
     ''' <summary>
     ''' Runs pAction while a timer hands each form that it opens (a dialog shown with ShowDialog) to
     ''' pAnswer, and closes each message box. Returns the message boxes' texts. An exception thrown by
-    ''' pAnswer closes its form and is thrown again once pAction returns.
+    ''' pAnswer closes its form and is thrown again once pAction returns; so is a pAnswer that got no form.
     ''' </summary>
     Function WhileShown(pAction As Action, Optional pAnswer As Action(Of Form) = Nothing) As List(Of String)
         Dim known As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList()
         Dim messages As New List(Of String)
         Dim failure As Exception = Nothing
+        Dim answered As Boolean = False
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
@@ -51,6 +52,7 @@ Module Ui
                             Continue For
                         End If
                         If pAnswer Is Nothing Then Continue For
+                        answered = True
                         Try
                             pAnswer(f)
                         Catch ex As Exception
@@ -63,6 +65,7 @@ Module Ui
             pAction()
         End Using
         If failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", failure)
+        If pAnswer IsNot Nothing AndAlso Not answered Then Throw New Exception("No dialog opened")
         Return messages
     End Function
 
