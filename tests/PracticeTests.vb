@@ -38,7 +38,7 @@ Partial Public Class PracticeTests
         Start()
         Dim db As New Lap2Db(pBoardTables:=False)
         db.Exec("insert into m_tp(tp_no, class, driver_name) values(101, 'GT', 'Alice')")
-        db.Exec("insert into session_h(session_id, tp_no) values(1, 101)")
+        db.Exec("insert into session_h values(1, 101, @p0, 3, 60500, 61245, 61245, 0)", Now.ToString("yyyy-MM-dd HH:mm:ss"))
         db.Exec("insert into session_d(session_id, lap, lap_time) values(1, 1, 61234), (1, 2, 60500), (1, 3, 62000)")
         Start()
         Return db
@@ -67,6 +67,12 @@ Partial Public Class PracticeTests
             Assert.Equal(3, Main.DataGridViewLap.Rows.Count)
             Dim row As DataGridViewRow = Main.DataGridViewLap.Rows(1)
             Assert.Equal({"1", "101", "2", "60.5", ""}, row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString))
+        End Using
+        ' The timing board started in the same folder reads it.
+        Using board As New TimingBoardHD.FormMain
+            board.Show()
+            Tick(board.TimerUpdate)
+            Assert.Equal({"Alice", "60.500"}, {board.LabelName1.Text, board.LabelLastLapTime1.Text})
         End Using
     End Sub
 
