@@ -56,6 +56,15 @@ Public Class BoardTests
         Start()
         Assert.Equal(ConnectionState.Open, DirectCast(Field(Board, "Connection"), SQLiteConnection).State)
         Assert.Equal("P1 Alice Red GT 10L 61.234 63.000", Row(1))
+        ' Started from another folder, it reads the lap2.db in its own.
+        Dim folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Start()
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
+        Assert.Equal("P1 Alice Red GT 10L 61.234 63.000", Row(1))
     End Sub
 
     <Fact>
@@ -191,6 +200,9 @@ Public Class BoardTests
                        Dim d As DialogConfig = DirectCast(f, DialogConfig)
                        Assert.Equal({"Practice", "1000", "m"}, {d.TextBoxTrackName.Text, d.TextBoxLength.Text, d.LabelUnit.Text})
                        d.TextBoxTrackName.Text = "North Loop"
+                       d.TextBoxLength.Text = ""
+                       Assert.Single(WhileShown(Sub() d.OK_Button.PerformClick()))
+                       Assert.True(d.Visible)
                        d.TextBoxLength.Text = "0.5"
                        d.RadioButtonMile.Checked = True
                        d.RadioButtonSpeed.Checked = True

@@ -2,6 +2,12 @@ Public Class DialogConfig
 
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' A track length that is no number would throw in FormClosing, so the dialog stays open.
+        If Not IsNumeric(TextBoxLength.Text) Then
+            MsgBox("Track Length must be a number.", MsgBoxStyle.Information, "Config")
+            TextBoxLength.Focus()
+            Return
+        End If
         ' DialogResult must be set before Close, so that FormClosing sees OK and saves the
         ' settings.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

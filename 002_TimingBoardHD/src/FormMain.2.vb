@@ -4,9 +4,9 @@ Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
     Public Sub OpenDB()
-        Dim mDBPath As String = My.Application.Info.DirectoryPath & "\lap2.db"
+        Dim mDBPath As String = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "lap2.db")
         If System.IO.File.Exists(mDBPath) Then
-            Connection.ConnectionString = "Version=3;Data Source=lap2.db;New=False;Compress=True;Pooling=True;Password=YOUR_DB_PASSWORD"
+            Connection.ConnectionString = "Version=3;Data Source=" & mDBPath & ";New=False;Compress=True;Pooling=True;Password=YOUR_DB_PASSWORD"
             Connection.Open()
         Else
             Call MsgBox("sytenix's Practiceと同じフォルダで起動してください")

@@ -521,6 +521,8 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub SaveScreenPos()
+        ' Minimized, Size and Location hold the title-bar size off screen: the last saved place stays.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
         My.Settings.FormHight = Me.Size.Height
         My.Settings.FormWidth = Me.Size.Width
         My.Settings.FormPosX = Me.Location.X
