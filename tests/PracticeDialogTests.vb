@@ -60,6 +60,12 @@ Partial Public Class PracticeTests
                      cfg.TextBoxTrackName.Text = "North Loop"
                      cfg.TextBoxMinLap.Text = "fast"
                      Assert.Equal({PracticeResources.ConfigString3}, WhileShown(Sub() cfg.ButtonOK.PerformClick()))
+                     ' It stays open, and keeps the edits when the focus comes back; nothing is changed yet.
+                     Raise(cfg, "Activated")
+                     Assert.True(cfg.Visible)
+                     Assert.Equal({"North Loop", "fast"}, {cfg.TextBoxTrackName.Text, cfg.TextBoxMinLap.Text})
+                     Assert.Equal("", PracticeSettings.Default.trackName)
+                     cfg.ButtonCancel.PerformClick()
                  End Sub)
         PracticeSettings.Default.Reload()
         Assert.Equal({"", "10"}, {PracticeSettings.Default.trackName, PracticeSettings.Default.lapMin.ToString})
@@ -83,6 +89,8 @@ Partial Public Class PracticeTests
             PracticeSettings.Default.trackName = "North Loop"
             For Each monthsAndEntry In {({0, 0}), ({1, 1}), ({3, 2}), ({6, 3}), ({12, 4})}
                 PracticeSettings.Default.autoDeleteMonth = monthsAndEntry(0)
+                ' Closed and opened again: it loads the stored values anew.
+                Raise(cfg, "FormClosed", New FormClosedEventArgs(CloseReason.UserClosing))
                 Raise(cfg, "Activated")
                 Assert.Equal(monthsAndEntry(1), cfg.ComboBoxAutoDelete.SelectedIndex)
                 PracticeSettings.Default.autoDeleteMonth = -1

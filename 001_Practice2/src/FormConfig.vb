@@ -3,6 +3,7 @@ Imports System.Data.SQLite
 Public Class FormConfig
 
     Public Connection As SQLiteConnection
+    Private mLoaded As Boolean
 
     Public Sub New()
 
@@ -48,14 +49,14 @@ Public Class FormConfig
             Return
         End If
 
-        Call SaveMySettings()
+        If Not SaveMySettings() Then Return
 
         Me.Close()
 
     End Sub
 
     'アプリケーション設定の保存
-    Private Sub SaveMySettings()
+    Private Function SaveMySettings() As Boolean
 
         Try
             With My.Settings
@@ -109,13 +110,15 @@ Public Class FormConfig
                 .Save()
             End With
         Catch ex As Exception
-            ' Settings assigned before the failing line remain changed in memory, but Save is not
-            ' reached.
+            ' Settings assigned before the failing line are put back as stored, and the form stays
+            ' open.
+            My.Settings.Reload()
             MsgBox(My.Resources.ConfigString3, MsgBoxStyle.Information, "Config")
-            Return
+            Return False
         End Try
+        Return True
 
-    End Sub
+    End Function
 
     Private Sub ButtonCancel_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCancel.Click
 
@@ -125,11 +128,13 @@ Public Class FormConfig
 
     ''' <summary>
     ''' Activated fires every time the form regains focus, including after a message box or the
-    ''' driver-list dialog closes. Each time, all controls are reloaded from the stored settings,
-    ''' replacing values not yet saved.
+    ''' driver-list dialog closes. Only the first time after the form opens are the controls loaded
+    ''' from the stored settings, so values not yet saved stay.
     ''' </summary>
     Private Sub FormConfig_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
 
+        If mLoaded Then Return
+        mLoaded = True
         TextBoxTrackName.Text = My.Settings.trackName
         TextBoxMinLap.Text = My.Settings.lapMin.ToString
         TextBoxMaxLap.Text = My.Settings.lapMax.ToString
@@ -193,6 +198,12 @@ Public Class FormConfig
         CheckBoxILapMode.Visible = True
         TextBoxIpAdd.Visible = False
         LabelIpAdd.Visible = False
+
+    End Sub
+
+    Private Sub FormConfig_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+        mLoaded = False
 
     End Sub
 
