@@ -8,13 +8,13 @@ Public Class FormMain
     Public con As SQLiteConnection
 
     ''' <summary>
-    ''' Opens lap2.db in the current folder, creating the file and its tables where missing, while the
+    ''' Opens lap2.db in the program's folder, creating the file and its tables where missing, while the
     ''' splash shows what is being done.
     ''' </summary>
     Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FormSplash.Show()
         FormSplash.LabelStat.Text = "Opening lap2.db"
-        con = New SQLiteConnection("Version=3;Data Source=lap2.db;New=False;Compress=True;Pooling=True;Password=YOUR_DB_PASSWORD")
+        con = New SQLiteConnection("Version=3;Data Source=" & System.IO.Path.Combine(My.Application.Info.DirectoryPath, "lap2.db") & ";New=False;Compress=True;Pooling=True;Password=YOUR_DB_PASSWORD")
         con.Open()
 
         FormSplash.LabelStat.Text = "Creating tables"
