@@ -57,13 +57,7 @@ Public Class BoardTests
         Assert.Equal(ConnectionState.Open, DirectCast(Field(Board, "Connection"), SQLiteConnection).State)
         Assert.Equal("P1 Alice Red GT 10L 61.234 63.000", Row(1))
         ' Started from another folder, it reads the lap2.db in its own.
-        Dim folder As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = IO.Path.GetTempPath()
-        Try
-            Start()
-        Finally
-            Environment.CurrentDirectory = folder
-        End Try
+        FromAnotherFolder(AddressOf Start)
         Assert.Equal("P1 Alice Red GT 10L 61.234 63.000", Row(1))
     End Sub
 

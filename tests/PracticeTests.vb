@@ -69,13 +69,7 @@ Partial Public Class PracticeTests
             Assert.Equal({"1", "101", "2", "60.5", ""}, row.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString))
         End Using
         ' Started from another folder, it opens the lap2.db in its own.
-        Dim folder As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = IO.Path.GetTempPath()
-        Try
-            Start()
-        Finally
-            Environment.CurrentDirectory = folder
-        End Try
+        FromAnotherFolder(AddressOf Start)
         Assert.Equal(3, Main.DataGridViewLap.Rows.Count)
         ' The timing board started in the same folder reads it.
         Using board As New TimingBoardHD.FormMain

@@ -25,6 +25,17 @@ Module Ui
         Raise(pTimer, "Tick")
     End Sub
 
+    ''' <summary>Runs pAction in another current folder, as when a program is started from elsewhere.</summary>
+    Sub FromAnotherFolder(pAction As Action)
+        Dim folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            pAction()
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
+    End Sub
+
     Function Field(pObject As Object, pName As String) As Object
         Return pObject.GetType().GetField(pName, Hidden).GetValue(pObject)
     End Function
