@@ -17,6 +17,8 @@ Public Class BoardTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Board IsNot Nothing Then Board.Close() : Board.Dispose()
+        ' Disposed here, with the message boxes that it owns, not by a finalizer at unload.
+        TimingBoardHD.My.MyProject.Forms.DialogConfig = Nothing
         Db.Dispose()
     End Sub
 
