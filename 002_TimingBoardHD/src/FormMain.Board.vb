@@ -47,16 +47,16 @@ Partial Public Class FormMain
     ''' slot 0 with pDataPos 10 shows "P11". A pDispPos outside 0-19 writes nothing.
     ''' </summary>
     Private Sub WriteBoard(ByVal pDispPos As Integer, ByVal pDataPos As Integer, ByVal ptable As DataTable)
-        ' AddInfo must be 0, 1 or 2. Any other value leaves Td3Field empty, and the column lookup
+        ' AddInfo must be 0, 1 or 2. Any other value leaves AddInfoField empty, and the column lookup
         ' below fails for every row.
-        Dim Td3Field As String = ""
+        Dim AddInfoField As String = ""
         Select Case My.Settings.AddInfo
             Case 0
-                Td3Field = "AveLap"
+                AddInfoField = "AveLap"
             Case 1
-                Td3Field = "ContBest"
+                AddInfoField = "ContBest"
             Case 2
-                Td3Field = "Speed"
+                AddInfoField = "Speed"
         End Select
         Dim wRow As DataRow
 
@@ -71,7 +71,7 @@ Partial Public Class FormMain
                 ' "0.000" gives three decimals, e.g. 62.5 prints as "62.500". A DBNull value
                 ' prints as an empty string.
                 LabelLastLapTime1.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap1.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap1.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 1
                 LabelPos2.Text = "P" & (pDataPos + 1).ToString
                 LabelName2.Text = wRow.Item("Driver").ToString
@@ -79,7 +79,7 @@ Partial Public Class FormMain
                 LabelClass2.Text = wRow.Item("Class").ToString
                 LabelLap2.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime2.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap2.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap2.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 2
                 LabelPos3.Text = "P" & (pDataPos + 1).ToString
                 LabelName3.Text = wRow.Item("Driver").ToString
@@ -87,7 +87,7 @@ Partial Public Class FormMain
                 LabelClass3.Text = wRow.Item("Class").ToString
                 LabelLap3.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime3.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap3.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap3.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 3
                 LabelPos4.Text = "P" & (pDataPos + 1).ToString
                 LabelName4.Text = wRow.Item("Driver").ToString
@@ -95,7 +95,7 @@ Partial Public Class FormMain
                 LabelClass4.Text = wRow.Item("Class").ToString
                 LabelLap4.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime4.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap4.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap4.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 4
                 LabelPos5.Text = "P" & (pDataPos + 1).ToString
                 LabelName5.Text = wRow.Item("Driver").ToString
@@ -103,7 +103,7 @@ Partial Public Class FormMain
                 LabelClass5.Text = wRow.Item("Class").ToString
                 LabelLap5.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime5.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap5.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap5.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 5
                 LabelPos6.Text = "P" & (pDataPos + 1).ToString
                 LabelName6.Text = wRow.Item("Driver").ToString
@@ -111,7 +111,7 @@ Partial Public Class FormMain
                 LabelClass6.Text = wRow.Item("Class").ToString
                 LabelLap6.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime6.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap6.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap6.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 6
                 LabelPos7.Text = "P" & (pDataPos + 1).ToString
                 LabelName7.Text = wRow.Item("Driver").ToString
@@ -119,7 +119,7 @@ Partial Public Class FormMain
                 LabelClass7.Text = wRow.Item("Class").ToString
                 LabelLap7.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime7.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap7.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap7.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 7
                 LabelPos8.Text = "P" & (pDataPos + 1).ToString
                 LabelName8.Text = wRow.Item("Driver").ToString
@@ -127,7 +127,7 @@ Partial Public Class FormMain
                 LabelClass8.Text = wRow.Item("Class").ToString
                 LabelLap8.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime8.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap8.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap8.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 8
                 LabelPos9.Text = "P" & (pDataPos + 1).ToString
                 LabelName9.Text = wRow.Item("Driver").ToString
@@ -135,7 +135,7 @@ Partial Public Class FormMain
                 LabelClass9.Text = wRow.Item("Class").ToString
                 LabelLap9.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime9.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap9.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap9.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 9
                 LabelPos10.Text = "P" & (pDataPos + 1).ToString
                 LabelName10.Text = wRow.Item("Driver").ToString
@@ -143,7 +143,7 @@ Partial Public Class FormMain
                 LabelClass10.Text = wRow.Item("Class").ToString
                 LabelLap10.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime10.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap10.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap10.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 10
                 LabelPos11.Text = "P" & (pDataPos + 1).ToString
                 LabelName11.Text = wRow.Item("Driver").ToString
@@ -151,7 +151,7 @@ Partial Public Class FormMain
                 LabelClass11.Text = wRow.Item("Class").ToString
                 LabelLap11.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime11.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap11.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap11.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 11
                 LabelPos12.Text = "P" & (pDataPos + 1).ToString
                 LabelName12.Text = wRow.Item("Driver").ToString
@@ -159,7 +159,7 @@ Partial Public Class FormMain
                 LabelClass12.Text = wRow.Item("Class").ToString
                 LabelLap12.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime12.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap12.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap12.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 12
                 LabelPos13.Text = "P" & (pDataPos + 1).ToString
                 LabelName13.Text = wRow.Item("Driver").ToString
@@ -167,7 +167,7 @@ Partial Public Class FormMain
                 LabelClass13.Text = wRow.Item("Class").ToString
                 LabelLap13.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime13.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap13.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap13.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 13
                 LabelPos14.Text = "P" & (pDataPos + 1).ToString
                 LabelName14.Text = wRow.Item("Driver").ToString
@@ -175,7 +175,7 @@ Partial Public Class FormMain
                 LabelClass14.Text = wRow.Item("Class").ToString
                 LabelLap14.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime14.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap14.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap14.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 14
                 LabelPos15.Text = "P" & (pDataPos + 1).ToString
                 LabelName15.Text = wRow.Item("Driver").ToString
@@ -183,7 +183,7 @@ Partial Public Class FormMain
                 LabelClass15.Text = wRow.Item("Class").ToString
                 LabelLap15.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime15.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap15.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap15.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 15
                 LabelPos16.Text = "P" & (pDataPos + 1).ToString
                 LabelName16.Text = wRow.Item("Driver").ToString
@@ -191,7 +191,7 @@ Partial Public Class FormMain
                 LabelClass16.Text = wRow.Item("Class").ToString
                 LabelLap16.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime16.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap16.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap16.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 16
                 LabelPos17.Text = "P" & (pDataPos + 1).ToString
                 LabelName17.Text = wRow.Item("Driver").ToString
@@ -199,7 +199,7 @@ Partial Public Class FormMain
                 LabelClass17.Text = wRow.Item("Class").ToString
                 LabelLap17.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime17.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap17.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap17.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 17
                 LabelPos18.Text = "P" & (pDataPos + 1).ToString
                 LabelName18.Text = wRow.Item("Driver").ToString
@@ -207,7 +207,7 @@ Partial Public Class FormMain
                 LabelClass18.Text = wRow.Item("Class").ToString
                 LabelLap18.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime18.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap18.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap18.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 18
                 LabelPos19.Text = "P" & (pDataPos + 1).ToString
                 LabelName19.Text = wRow.Item("Driver").ToString
@@ -215,7 +215,7 @@ Partial Public Class FormMain
                 LabelClass19.Text = wRow.Item("Class").ToString
                 LabelLap19.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime19.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap19.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap19.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
             Case 19
                 LabelPos20.Text = "P" & (pDataPos + 1).ToString
                 LabelName20.Text = wRow.Item("Driver").ToString
@@ -223,7 +223,7 @@ Partial Public Class FormMain
                 LabelClass20.Text = wRow.Item("Class").ToString
                 LabelLap20.Text = wRow.Item("Laps").ToString & "L"
                 LabelLastLapTime20.Text = String.Format("{0:0.000}", wRow.Item("BestLap"))
-                LabelBestLap20.Text = String.Format("{0:0.000}", wRow.Item(Td3Field))
+                LabelBestLap20.Text = String.Format("{0:0.000}", wRow.Item(AddInfoField))
         End Select
         wRow = Nothing
     End Sub
@@ -475,11 +475,11 @@ Partial Public Class FormMain
 
 #Region "screen"
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         SaveScreenPos()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'version
         Dim fvi As FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -591,7 +591,7 @@ Partial Public Class FormMain
     ''' Clicking the class title toggles overall/class mode and refreshes at once instead of waiting
     ''' for the timer.
     ''' </summary>
-    Private Sub LabelRaceNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelClassName.Click
+    Private Sub LabelClassName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelClassName.Click
         If DispMode = "all" Then
             DispMode = "class"
         Else
@@ -604,7 +604,7 @@ Partial Public Class FormMain
     ''' <summary>
     ''' Clicking the clock toggles TodayDataOnly and refreshes immediately.
     ''' </summary>
-    Private Sub ToayDataOnlyChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTime.Click
+    Private Sub TodayDataOnlyChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTime.Click
         If TodayDataOnly Then
             TodayDataOnly = False
         Else
