@@ -51,11 +51,11 @@ Partial Public Class FormMain
         ' below fails for every row.
         Dim AddInfoField As String = ""
         Select Case My.Settings.AddInfo
-            Case 0
+            Case My.MySettings.eAddInfo.AveLAP
                 AddInfoField = "AveLap"
-            Case 1
+            Case My.MySettings.eAddInfo.BestLAP
                 AddInfoField = "ContBest"
-            Case 2
+            Case My.MySettings.eAddInfo.Speed
                 AddInfoField = "Speed"
         End Select
         Dim wRow As DataRow
@@ -618,11 +618,11 @@ Partial Public Class FormMain
         ' The sort key follows the extra column currently configured. With AddInfo outside 0-2,
         ' SortOrder keeps its previous value.
         Select Case My.Settings.AddInfo
-            Case 0
+            Case My.MySettings.eAddInfo.AveLAP
                 SortOrder = "ave_lap"
-            Case 1
+            Case My.MySettings.eAddInfo.BestLAP
                 SortOrder = "cont3"
-            Case 2
+            Case My.MySettings.eAddInfo.Speed
                 SortOrder = "speed"
         End Select
 
@@ -655,8 +655,8 @@ Partial Public Class FormMain
         Dim SpdUnitLabel As String = ""
         ' A SpeedUnit other than 0 or 1 leaves the speed header blank.
         Select Case My.Settings.SpeedUnit
-            Case 0 : SpdUnitLabel = "km/h"
-            Case 1 : SpdUnitLabel = "MPH"
+            Case My.MySettings.eUnit.Km : SpdUnitLabel = "km/h"
+            Case My.MySettings.eUnit.Mile : SpdUnitLabel = "MPH"
         End Select
 
         ' The asterisk marks the column the results are sorted by. Any SortOrder other than
@@ -664,21 +664,21 @@ Partial Public Class FormMain
         If SortOrder = "best_lap" Then
             LabelBestLap.Text = "Best Lap*"
             Select Case My.Settings.AddInfo
-                Case 0
+                Case My.MySettings.eAddInfo.AveLAP
                     LabelBestC3Lap.Text = "Ave Lap"
-                Case 1
+                Case My.MySettings.eAddInfo.BestLAP
                     LabelBestC3Lap.Text = "Cont 3 Best"
-                Case 2
+                Case My.MySettings.eAddInfo.Speed
                     LabelBestC3Lap.Text = SpdUnitLabel
             End Select
         Else
             LabelBestLap.Text = "Best Lap"
             Select Case My.Settings.AddInfo
-                Case 0
+                Case My.MySettings.eAddInfo.AveLAP
                     LabelBestC3Lap.Text = "Ave Lap*"
-                Case 1
+                Case My.MySettings.eAddInfo.BestLAP
                     LabelBestC3Lap.Text = "Cont 3 Best*"
-                Case 2
+                Case My.MySettings.eAddInfo.Speed
                     LabelBestC3Lap.Text = SpdUnitLabel & "*"
             End Select
         End If

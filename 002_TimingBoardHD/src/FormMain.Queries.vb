@@ -52,13 +52,13 @@ Partial Public Class FormMain
 
         Dim l_Speed As String = ""
         Select Case My.Settings.SpeedUnit
-            Case 0
+            Case My.MySettings.eUnit.Km
                 ' Best lap is stored in milliseconds, so dividing by 1000 gives seconds, and
                 ' multiplying by 3600 scales to one hour. The trailing /1000 makes this variant a
                 ' thousandth of the unit 1 value. For example, TrackLength 1000 and a 60000 ms
                 ' best lap give 60 here and 60000 for unit 1.
                 l_Speed = My.Settings.TrackLength.ToString & "/(cast(min(session_h.best_lap) as real)/1000)*3600/1000 Speed, "
-            Case 1
+            Case My.MySettings.eUnit.Mile
                 l_Speed = My.Settings.TrackLength.ToString & "/(cast(min(session_h.best_lap) as real)/1000)*3600 Speed, "
         End Select
 
