@@ -174,11 +174,9 @@ Public Class FormConfig
         ' current one.
         ButtonDriverListEdit.Enabled = My.Settings.secretMode
 
-        Dim numMonth As Integer
-        numMonth = My.Settings.autoDeleteMonth
         ' This maps months back to list positions 0, 1, 3, 6, 12 → 0 to 4. Any other stored value
         ' leaves the previous selection as it was.
-        Select Case numMonth
+        Select Case My.Settings.autoDeleteMonth
             Case 0 '自動削除しない
                 ComboBoxAutoDelete.SelectedIndex = 0
             Case 1

@@ -75,10 +75,9 @@ Public Class FormTP
             TextBoxMailAdd.UseSystemPasswordChar = False
         End If
 
-        Dim convString As String = TextBoxMailAdd.Text
         ' Full-width characters become half-width. Setting Text re-raises this event; the
         ' comparison ends that second pass.
-        convString = StrConv(convString, VbStrConv.Narrow, 0)
+        Dim convString As String = StrConv(TextBoxMailAdd.Text, VbStrConv.Narrow, 0)
 
         If TextBoxMailAdd.Text <> convString Then
             TextBoxMailAdd.Text = convString

@@ -25,7 +25,6 @@ Partial Public Class FormMain
         Dim wAdapter As SQLiteDataAdapter
 
         Dim l_OrderByLap As String = ""
-        Dim l_OrderBySpeed As String = ""
         Dim l_WHERETodayOnly As String
 
         If TodayDataOnly = True Then
